@@ -136,7 +136,7 @@ Public Class Main
 
     ' [ About ]
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
-        AboutWindow.Show()
+        About.Show()
     End Sub
 
 

@@ -35,8 +35,10 @@ Public Class Main
             LoadDialog.Filter = "Image Files (*.jpg)|*.jpg|Image Files (*.png)|*.png|Image Files (*.bmp)|*.bmp"
             If LoadDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' FromFile keeps the file locked while the image lives, so saving over the loaded
-                ' file fails.
+                ' file fails. The picture it replaces is disposed.
+                Dim OldImage As Image = ImageBox.Image
                 ImageBox.Image = Image.FromFile(LoadDialog.FileName)
+                If OldImage IsNot Nothing Then OldImage.Dispose()
                 ' Set only after a successful load, so Restore reloads the last good file. Before
                 ' any load it is Nothing and Restore shows its error.
                 FilePath = LoadDialog.FileName
@@ -95,14 +97,19 @@ Public Class Main
             WmImage = ImageBox.Image
             ' Graphics.FromImage draws straight onto the Image held by ImageBox, so each Apply
             ' adds to earlier text until Restore reloads the file. It throws when no image is
-            ' loaded or the image has an indexed pixel format, and both cases end in the generic
-            ' error box.
+            ' loaded, which ends in the generic error box. It can't draw on an indexed pixel
+            ' format, so such a picture is first copied to a 32-bit Bitmap that replaces it.
+            If (WmImage.PixelFormat And System.Drawing.Imaging.PixelFormat.Indexed) <> 0 Then WmImage = New Bitmap(WmImage)
             WmGraphics = System.Drawing.Graphics.FromImage(WmImage)
 
             ' PosX and PosY are pixels of the image itself, not of the 400x400 zoomed box, so on a
             ' picture 2000 pixels wide X=1000 starts the text at its horizontal middle.
             WmGraphics.DrawString(WatermarkText.Text, WmFont, WmRectF, New Point(PosX, PosY))
+            WmGraphics.Dispose()
+            WmRectF.Dispose()
+            Dim OldImage As Image = ImageBox.Image
             ImageBox.Image = WmImage
+            If OldImage IsNot WmImage Then OldImage.Dispose()
 
         Catch ex As Exception
             MsgBox("Error.", MsgBoxStyle.Critical, "Error")
@@ -113,7 +120,9 @@ Public Class Main
     ' [ Restore Image ]
     Private Sub Restore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Restore.Click
         Try
+            Dim OldImage As Image = ImageBox.Image
             ImageBox.Image = Image.FromFile(FilePath)
+            OldImage.Dispose()
         Catch ex As Exception
             MsgBox("Error resting image. Failed to load '" & FilePath & "'. Restart program", MsgBoxStyle.Critical, "Error")
         End Try

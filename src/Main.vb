@@ -52,11 +52,11 @@ Public Class Main
     ' [ File >> Save Image ]
     Private Sub SaveImageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveImageToolStripMenuItem.Click
         Try
-            Dim LoadDialog As SaveFileDialog = New SaveFileDialog
-            LoadDialog.Title = "Save Image"
-            LoadDialog.Filter = "PNG Image File (*.png)|*.png"
-            If LoadDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-                ImageBox.Image.Save(LoadDialog.FileName, System.Drawing.Imaging.ImageFormat.Png)
+            Dim SaveDialog As SaveFileDialog = New SaveFileDialog
+            SaveDialog.Title = "Save Image"
+            SaveDialog.Filter = "PNG Image File (*.png)|*.png"
+            If SaveDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+                ImageBox.Image.Save(SaveDialog.FileName, System.Drawing.Imaging.ImageFormat.Png)
             End If
         Catch ex As Exception
             MsgBox("Error saving image. Make sure file name does not exist.", MsgBoxStyle.Critical, "Error")
@@ -89,11 +89,11 @@ Public Class Main
     Private Sub Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Apply.Click
         Try
 
-            Dim WmRectF As Brush
+            Dim WmBrush As Brush
             Dim WmGraphics As Graphics
             Dim WmImage As Image
 
-            WmRectF = New SolidBrush(Color.FromArgb(MainAlpha, MainRed, MainGreen, MainBlue))
+            WmBrush = New SolidBrush(Color.FromArgb(MainAlpha, MainRed, MainGreen, MainBlue))
             WmImage = ImageBox.Image
             ' Graphics.FromImage draws straight onto the Image held by ImageBox, so each Apply
             ' adds to earlier text until Restore reloads the file. It throws when no image is
@@ -104,9 +104,9 @@ Public Class Main
 
             ' PosX and PosY are pixels of the image itself, not of the 400x400 zoomed box, so on a
             ' picture 2000 pixels wide X=1000 starts the text at its horizontal middle.
-            WmGraphics.DrawString(WatermarkText.Text, WmFont, WmRectF, New Point(PosX, PosY))
+            WmGraphics.DrawString(WatermarkText.Text, WmFont, WmBrush, New Point(PosX, PosY))
             WmGraphics.Dispose()
-            WmRectF.Dispose()
+            WmBrush.Dispose()
             Dim OldImage As Image = ImageBox.Image
             ImageBox.Image = WmImage
             If OldImage IsNot WmImage Then OldImage.Dispose()

@@ -20,17 +20,17 @@ Public Class About
         For Each tp In TabControl1.TabPages
             ' The designer makes every label white, so this near-white page colour and the black
             ' text below keep them readable. Nested controls are not recoloured.
-            tp.BackColor = Color.FromArgb(CInt(CByte(255)), CInt(CByte(250)), CInt(CByte(250)), CInt(CByte(250)))
+            tp.BackColor = Color.FromArgb(255, 250, 250, 250)
             Dim c As Control
             For Each c In tp.Controls
                 c.ForeColor = Color.Black
             Next
         Next
 
-        Product.Text = "Product Name: " & Convert.ToString(My.Application.Info.ProductName)
+        Product.Text = "Product Name: " & My.Application.Info.ProductName
         Ver.Text = "Version: " & Convert.ToString(My.Application.Info.Version)
-        Dev.Text = "Developed by " & Convert.ToString(My.Application.Info.CompanyName) & vbCrLf & vbCrLf & "From "
-        Copy.Text = Convert.ToString(My.Application.Info.Copyright)
+        Dev.Text = "Developed by " & My.Application.Info.CompanyName & vbCrLf & vbCrLf & "From "
+        Copy.Text = My.Application.Info.Copyright
 
     End Sub
 

@@ -35,10 +35,8 @@ Public Class Main
             LoadDialog.Filter = "Image Files (*.jpg)|*.jpg|Image Files (*.png)|*.png|Image Files (*.bmp)|*.bmp"
             If LoadDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' FromFile keeps the file locked while the image lives, so saving over the loaded
-                ' file fails. The picture it replaces is disposed.
-                Dim OldImage As Image = ImageBox.Image
-                ImageBox.Image = Image.FromFile(LoadDialog.FileName)
-                If OldImage IsNot Nothing Then OldImage.Dispose()
+                ' file fails.
+                ReplaceImage(Image.FromFile(LoadDialog.FileName))
                 ' Set only after a successful load, so Restore reloads the last good file. Before
                 ' any load it is Nothing and Restore shows its error.
                 FilePath = LoadDialog.FileName
@@ -107,9 +105,7 @@ Public Class Main
             WmGraphics.DrawString(WatermarkText.Text, WmFont, WmBrush, New Point(PosX, PosY))
             WmGraphics.Dispose()
             WmBrush.Dispose()
-            Dim OldImage As Image = ImageBox.Image
-            ImageBox.Image = WmImage
-            If OldImage IsNot WmImage Then OldImage.Dispose()
+            ReplaceImage(WmImage)
 
         Catch ex As Exception
             MsgBox("Error.", MsgBoxStyle.Critical, "Error")
@@ -120,12 +116,18 @@ Public Class Main
     ' [ Restore Image ]
     Private Sub Restore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Restore.Click
         Try
-            Dim OldImage As Image = ImageBox.Image
-            ImageBox.Image = Image.FromFile(FilePath)
-            OldImage.Dispose()
+            ReplaceImage(Image.FromFile(FilePath))
         Catch ex As Exception
             MsgBox("Error resting image. Failed to load '" & FilePath & "'. Restart program", MsgBoxStyle.Critical, "Error")
         End Try
+    End Sub
+
+
+    ' Shows the new picture and disposes the one it replaces.
+    Private Sub ReplaceImage(ByVal NewImage As Image)
+        Dim OldImage As Image = ImageBox.Image
+        ImageBox.Image = NewImage
+        If OldImage IsNot Nothing AndAlso OldImage IsNot NewImage Then OldImage.Dispose()
     End Sub
 
 
